@@ -806,7 +806,7 @@ Public Class Uretec
 
     End Sub
 
-    Private Sub Rbtn10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rbtn10.CheckedChanged
+    Private Sub Rbtn10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rbtn10.CheckedChanged, Rbtn20.CheckedChanged, Rbtn30.CheckedChanged, RBtn40.CheckedChanged, RBtn50.CheckedChanged, RBtn60.CheckedChanged
 
         If Rbtn10.Checked = True Then
             seciliRbtn = 1
@@ -824,8 +824,7 @@ Public Class Uretec
         ' Choosing a delay copies the password at once with that delay. The choice is saved only
         ' after that copy has been started.
         PanoyaAlBtn.PerformClick()
-        ' Only Rbtn10 has this handler, so seciliRbtn is saved only when a change checks or
-        ' unchecks Rbtn10.
+        ' All six delay buttons share this handler, so every change of the delay is saved.
         SaveSetting(Application.ProductName, Me.ProductName, "Seçili Sime Option", seciliRbtn)
 
     End Sub
