@@ -25,7 +25,6 @@ Public Class UretecTests
             End Try
         End If
         form.Show()
-        Application.DoEvents()
         formlar.Add(form)
         Return form
     End Function
