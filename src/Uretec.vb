@@ -130,6 +130,7 @@ Public Class Uretec
 
         ElseIf NumericUpDown1.Value = 8 Then
             Dim parola As String = KarmaStr.RastgeleParola.ParolaUret(8)
+            TxtParola.Text = parola
 
             If RadioButton1.Checked = True Then
                 Dim parolaSayısal1 As String = Sayisal.SayisalDegerler.ParolaUret(8)
