@@ -50,7 +50,7 @@ Public Class Uretec
         ' shows the warning instead of copying.
         Select Case seciliRbtn
             Case 1
-                ' Checking Rbtn10 here raises Rbtn10_CheckedChanged. That handler calls
+                ' Checking Rbtn10 here raises SilmeSuresi_CheckedChanged. That handler calls
                 ' PanoyaAlBtn.PerformClick and saves the choice again.
                 Rbtn10.Checked = True
             Case 2
@@ -807,7 +807,7 @@ Public Class Uretec
 
     End Sub
 
-    Private Sub Rbtn10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rbtn10.CheckedChanged, Rbtn20.CheckedChanged, Rbtn30.CheckedChanged, RBtn40.CheckedChanged, RBtn50.CheckedChanged, RBtn60.CheckedChanged
+    Private Sub SilmeSuresi_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rbtn10.CheckedChanged, Rbtn20.CheckedChanged, Rbtn30.CheckedChanged, RBtn40.CheckedChanged, RBtn50.CheckedChanged, RBtn60.CheckedChanged
 
         If Rbtn10.Checked = True Then
             seciliRbtn = 1
