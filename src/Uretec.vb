@@ -82,7 +82,6 @@ Public Class Uretec
             TxtParola.PasswordChar = "●"
         Else
             ChkParolaGoster.Checked = True
-            TxtParola.PasswordChar.ToString()
         End If
 
         NumericUpDown1.Minimum = 6
